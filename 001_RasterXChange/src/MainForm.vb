@@ -178,7 +178,7 @@ Public Class MainForm
         Me.m_DevMode = Me.m_Printer.DevMode
         ' The format and its parameters are set before the settings are copied into the controls,
         ' so the controls show values for TIFF output.
-        Me.m_DevMode.Format() = ImageFormat.impFMT_TIFF
+        Me.m_DevMode.Format() = ImageFormat.format_TIFF
         Me.m_DevMode.FormatParameter("Image Type") = "BW:1"
         Me.m_DevMode.FormatParameter("Compression") = "CCITTFax4"
 

@@ -338,6 +338,56 @@ namespace RaldeRex {
             m_ConnectionPointContainer = (System.Runtime.InteropServices.ComTypes.IConnectionPointContainer)pObject;
         }
         
+        event _IPrinterEvents_OnStartDocEventHandler _IPrinterEvents_Event.OnStartDoc
+        {
+            add { add_OnStartDoc(value); }
+            remove { remove_OnStartDoc(value); }
+        }
+
+        event _IPrinterEvents_OnStartPageEventHandler _IPrinterEvents_Event.OnStartPage
+        {
+            add { add_OnStartPage(value); }
+            remove { remove_OnStartPage(value); }
+        }
+
+        event _IPrinterEvents_OnEndPageEventHandler _IPrinterEvents_Event.OnEndPage
+        {
+            add { add_OnEndPage(value); }
+            remove { remove_OnEndPage(value); }
+        }
+
+        event _IPrinterEvents_OnEndDocEventHandler _IPrinterEvents_Event.OnEndDoc
+        {
+            add { add_OnEndDoc(value); }
+            remove { remove_OnEndDoc(value); }
+        }
+
+        event _IPrinterEvents_OnErrorEventHandler _IPrinterEvents_Event.OnError
+        {
+            add { add_OnError(value); }
+            remove { remove_OnError(value); }
+        }
+
+        /// <summary>
+        ///Unadvise every sink still connected and release the connection point.
+        ///</summary>
+        public void Finalize()
+        {
+            lock (this)
+            {
+                if (m_ConnectionPoint != null)
+                {
+                    foreach (_IPrinterEvents_SinkHelper helper in m_aEventSinkHelpers)
+                    {
+                        m_ConnectionPoint.Unadvise(helper.m_dwCookie);
+                    }
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
+                    m_ConnectionPoint = null;
+                    m_aEventSinkHelpers = null;
+                }
+            }
+        }
+
         /// <summary>
         /// Finalization is suppressed after the explicit call so the same cleanup does not run a
         /// second time when the object is collected.

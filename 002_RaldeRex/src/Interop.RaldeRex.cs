@@ -400,6 +400,44 @@ namespace RaldeRex
     public interface IPrinter
     {
 
+        [System.Runtime.InteropServices.DispIdAttribute(1)]
+        string Name
+        {
+            [System.Runtime.InteropServices.DispIdAttribute(1)]
+            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+            [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
+            get;
+        }
+
+        [System.Runtime.InteropServices.DispIdAttribute(2)]
+        RaldeRex.IDevMode DevMode
+        {
+            [System.Runtime.InteropServices.DispIdAttribute(2)]
+            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+            [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)]
+            get;
+        }
+
+        [System.Runtime.InteropServices.DispIdAttribute(3)]
+        string ProtectionKey
+        {
+            [System.Runtime.InteropServices.DispIdAttribute(3)]
+            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+            [param: System.Runtime.InteropServices.In()]
+            [param: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
+            set;
+        }
+
+        [System.Runtime.InteropServices.DispIdAttribute(4)]
+        string ProtectionDevCode
+        {
+            [System.Runtime.InteropServices.DispIdAttribute(4)]
+            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+            [param: System.Runtime.InteropServices.In()]
+            [param: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
+            set;
+        }
+
         /// <summary>
         /// The DispIds 5 and 7 are not contiguous. They must match both the type library and the
         /// same members repeated on PrinterClass. waitForFinish is declared as a 4-byte int, not a
@@ -505,6 +543,15 @@ namespace RaldeRex
     }
 
     [System.Runtime.InteropServices.ComImportAttribute()]
+    [System.Runtime.InteropServices.GuidAttribute("FFB2EA71-D9D9-4CFC-ADD3-AFDBBCC322A0")]
+    [System.Runtime.InteropServices.CoClassAttribute(typeof(RaldeRex.PrinterClass))]
+    public interface Printer :
+        RaldeRex.IPrinter,
+        RaldeRex._IPrinterEvents_Event
+    {
+    }
+
+    [System.Runtime.InteropServices.ComImportAttribute()]
     [System.Runtime.InteropServices.GuidAttribute("409D7AC3-242B-44CA-AE2D-E8FD9ACB04E9")]
     [System.Runtime.InteropServices.ClassInterfaceAttribute(System.Runtime.InteropServices.ClassInterfaceType.None)]
     [System.Runtime.InteropServices.ComSourceInterfacesAttribute("RaldeRex._IPrinterEvents\0\0")]
@@ -514,6 +561,44 @@ namespace RaldeRex
         RaldeRex._IPrinterEvents_Event,
         RaldeRex.IProxy_IPrinterEvents
     {
+
+        [System.Runtime.InteropServices.DispIdAttribute(1)]
+        public virtual extern string Name
+        {
+            [System.Runtime.InteropServices.DispIdAttribute(1)]
+            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+            [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
+            get;
+        }
+
+        [System.Runtime.InteropServices.DispIdAttribute(2)]
+        public virtual extern RaldeRex.IDevMode DevMode
+        {
+            [System.Runtime.InteropServices.DispIdAttribute(2)]
+            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+            [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)]
+            get;
+        }
+
+        [System.Runtime.InteropServices.DispIdAttribute(3)]
+        public virtual extern string ProtectionKey
+        {
+            [System.Runtime.InteropServices.DispIdAttribute(3)]
+            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+            [param: System.Runtime.InteropServices.In()]
+            [param: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
+            set;
+        }
+
+        [System.Runtime.InteropServices.DispIdAttribute(4)]
+        public virtual extern string ProtectionDevCode
+        {
+            [System.Runtime.InteropServices.DispIdAttribute(4)]
+            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+            [param: System.Runtime.InteropServices.In()]
+            [param: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
+            set;
+        }
 
         /// <summary>
         /// extern with InternalCall: there is no managed body, and each call is routed through the
@@ -527,6 +612,16 @@ namespace RaldeRex
         [System.Runtime.InteropServices.DispIdAttribute(7)]
         [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         public virtual extern void WaitForPrintEvent([System.Runtime.InteropServices.InAttribute()] RaldeRex.PrintEvent @event, uint timeOut);
+
+        public virtual extern event RaldeRex._IPrinterEvents_OnStartDocEventHandler OnStartDoc;
+
+        public virtual extern event RaldeRex._IPrinterEvents_OnStartPageEventHandler OnStartPage;
+
+        public virtual extern event RaldeRex._IPrinterEvents_OnEndPageEventHandler OnEndPage;
+
+        public virtual extern event RaldeRex._IPrinterEvents_OnEndDocEventHandler OnEndDoc;
+
+        public virtual extern event RaldeRex._IPrinterEvents_OnErrorEventHandler OnError;
 
         /// <summary>
         /// Calling a Fire_ method raises that event on the component. Any sink attached in this
@@ -595,6 +690,20 @@ namespace RaldeRex
         [System.Runtime.InteropServices.DispIdAttribute(5)]
         [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         int OnError();
+    }
+
+    [System.Runtime.InteropServices.ComEventInterfaceAttribute(typeof(RaldeRex._IPrinterEvents), typeof(RaldeRex._IPrinterEvents_EventProvider))]
+    public interface _IPrinterEvents_Event
+    {
+        event RaldeRex._IPrinterEvents_OnStartDocEventHandler OnStartDoc;
+
+        event RaldeRex._IPrinterEvents_OnStartPageEventHandler OnStartPage;
+
+        event RaldeRex._IPrinterEvents_OnEndPageEventHandler OnEndPage;
+
+        event RaldeRex._IPrinterEvents_OnEndDocEventHandler OnEndDoc;
+
+        event RaldeRex._IPrinterEvents_OnErrorEventHandler OnError;
     }
 
     /// <summary>
