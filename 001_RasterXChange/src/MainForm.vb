@@ -101,9 +101,11 @@ Public Class MainForm
     Private Sub btnDst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDst.Click
         ' The destination shares the open dialog with the source, so each dialog starts from the
         ' last file picked in either.
+        openFileDlg.CheckFileExists = False                     ' The destination may be a new file
         If openFileDlg.ShowDialog() = DialogResult.OK Then
             txtDst.Text = openFileDlg.FileName
         End If
+        openFileDlg.CheckFileExists = True
     End Sub
 
     ' *********************************************************************
@@ -114,22 +116,25 @@ Public Class MainForm
     ' *********************************************************************
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         Dim nt As Integer
+        Dim mm As Double
 
         ' m_DevMode is assigned only in MainForm_Load, so this handler depends on Load having run.
         Me.m_DevMode.OutputFileName = txtDst.Text               ' Destination file name
 
-        ' CLng throws on empty or non-numeric text, and CInt throws above Integer range. Values of
+        ' Empty or non-numeric text reads as 0, and CInt throws above Integer range. Values of
         ' zero or less leave the DevMode width unchanged.
-        nt = CInt(CLng(txtPaperW.Text))
+        Double.TryParse(txtPaperW.Text, mm)
+        nt = CInt(mm * 10)
         If nt > 0 Then
-            ' The box holds millimetres and the DevMode holds tenths of a millimetre, so 210 mm is
-            ' stored as 2100.
-            Me.m_DevMode.PaperWidth = nt * 10                   ' Paper width
+            ' The box holds millimetres and the DevMode holds tenths of a millimetre, so 215.9 mm
+            ' is stored as 2159.
+            Me.m_DevMode.PaperWidth = nt                        ' Paper width
         End If
 
-        nt = CInt(CLng(txtPaperL.Text))
+        Double.TryParse(txtPaperL.Text, mm)
+        nt = CInt(mm * 10)
         If nt > 0 Then
-            Me.m_DevMode.PaperLength = nt * 10                  ' Paper length
+            Me.m_DevMode.PaperLength = nt                       ' Paper length
         End If
 
         If rdoPortrait.Checked = True Then                      ' Paper orientation
@@ -185,8 +190,8 @@ Public Class MainForm
         ' Copy printer name and settings into controls
         txtPrinter.Text = Me.m_Printer.Name
         txtDst.Text = Me.m_DevMode.OutputFileName
-        ' The Double quotient becomes text, so 2159 shows as "215.9". Printing rounds it back
-        ' through CLng to 216, which is stored as 2160.
+        ' The Double quotient becomes text, so 2159 shows as "215.9", and printing stores it back
+        ' as 2159.
         txtPaperW.Text = m_DevMode.PaperWidth / 10
         txtPaperL.Text = m_DevMode.PaperLength / 10
         ' Any orientation other than portrait is shown as landscape.

@@ -87,8 +87,14 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
-    Public Sub EmptyPaperTextThrows()
-        Box("txtPaperL").Text = ""
-        Assert.Throws(Of InvalidCastException)(Sub() Click("btnPrint"))
+    Public Sub EmptyOrNonNumericSizesLeaveThePaperAndStillPrint()
+        Box("txtSrc").Text = "report.pdf"
+        Box("txtPaperW").Text = ""
+        Box("txtPaperL").Text = "abc"
+        Click("btnPrint")
+        Dim devMode = form.m_Printer.DevMode
+        Assert.Equal(2159, devMode.PaperWidth)
+        Assert.Equal(2794, devMode.PaperLength)
+        Assert.Equal("! ERROR !", Box("txtStatus").Text)
     End Sub
 End Class
