@@ -17,14 +17,12 @@ namespace RaldeRex {
         ///</summary>
         private void Init()
         {
-            System.Runtime.InteropServices.ComTypes.IConnectionPoint pCP = null;
             // The GUID passed to FindConnectionPoint selects which event interface this provider
             // connects to on the container.
             System.Guid uuid = new System.Guid(new byte[] { 34, 92, 130, 56, 104, 236, 1, 64, 136, 194, 204, 194, 206, 47, 38, 147 });
             // FindConnectionPoint is called only with a container set by the constructor. Failures
             // surface as exceptions from the interop call.
-            m_ConnectionPointContainer.FindConnectionPoint(ref uuid, out pCP);
-            m_ConnectionPoint = (System.Runtime.InteropServices.ComTypes.IConnectionPoint)pCP;
+            m_ConnectionPointContainer.FindConnectionPoint(ref uuid, out m_ConnectionPoint);
             m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
 
@@ -45,11 +43,9 @@ namespace RaldeRex {
                     Init(); 
                 } 
                 _IPrinterEvents_SinkHelper helper = new _IPrinterEvents_SinkHelper();
-                int nCookie = 0;
                 // Every handler gets its own sink and its own Advise, even for the same event. The
                 // cookie is kept on the sink so Unadvise disconnects exactly this one.
-                m_ConnectionPoint.Advise(helper, out nCookie);
-                helper.m_dwCookie = nCookie;
+                m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
                 helper.m_OnStartDocDelegate = newHandler;
                 m_aEventSinkHelpers.Add(helper);
             }
@@ -116,9 +112,7 @@ namespace RaldeRex {
                     Init(); 
                 } 
                 _IPrinterEvents_SinkHelper helper = new _IPrinterEvents_SinkHelper();
-                int nCookie = 0;
-                m_ConnectionPoint.Advise(helper, out nCookie);
-                helper.m_dwCookie = nCookie;
+                m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
                 helper.m_OnStartPageDelegate = newHandler;
                 m_aEventSinkHelpers.Add(helper);
             }
@@ -172,9 +166,7 @@ namespace RaldeRex {
                     Init(); 
                 } 
                 _IPrinterEvents_SinkHelper helper = new _IPrinterEvents_SinkHelper();
-                int nCookie = 0;
-                m_ConnectionPoint.Advise(helper, out nCookie);
-                helper.m_dwCookie = nCookie;
+                m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
                 helper.m_OnEndPageDelegate = newHandler;
                 m_aEventSinkHelpers.Add(helper);
             }
@@ -228,9 +220,7 @@ namespace RaldeRex {
                     Init(); 
                 } 
                 _IPrinterEvents_SinkHelper helper = new _IPrinterEvents_SinkHelper();
-                int nCookie = 0;
-                m_ConnectionPoint.Advise(helper, out nCookie);
-                helper.m_dwCookie = nCookie;
+                m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
                 helper.m_OnEndDocDelegate = newHandler;
                 m_aEventSinkHelpers.Add(helper);
             }
@@ -284,9 +274,7 @@ namespace RaldeRex {
                     Init(); 
                 } 
                 _IPrinterEvents_SinkHelper helper = new _IPrinterEvents_SinkHelper();
-                int nCookie = 0;
-                m_ConnectionPoint.Advise(helper, out nCookie);
-                helper.m_dwCookie = nCookie;
+                m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
                 helper.m_OnErrorDelegate = newHandler;
                 m_aEventSinkHelpers.Add(helper);
             }
