@@ -19,7 +19,7 @@ namespace RaldeRex {
         {
             // The GUID passed to FindConnectionPoint selects which event interface this provider
             // connects to on the container.
-            System.Guid uuid = new System.Guid(new byte[] { 34, 92, 130, 56, 104, 236, 1, 64, 136, 194, 204, 194, 206, 47, 38, 147 });
+            System.Guid uuid = typeof(_IPrinterEvents).GUID;
             // FindConnectionPoint is called only with a container set by the constructor. Failures
             // surface as exceptions from the interop call.
             m_ConnectionPointContainer.FindConnectionPoint(ref uuid, out m_ConnectionPoint);
