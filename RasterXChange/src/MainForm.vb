@@ -30,8 +30,8 @@ Public Class MainForm
     '             
     ' ********************************************************************* 
     Private Function m_Printer_OnStartDoc() As Integer Handles m_Printer.OnStartDoc
-        ' The handlers return no value, so each event receives 0.
         txtStatus.Text = "Document started"
+        Return 0
     End Function
 
     ' ********************************************************************* 
@@ -45,6 +45,7 @@ Public Class MainForm
         Me.m_PageNum = Me.m_PageNum + 1
         ' Display page number
         txtStatus.Text = "page " & m_PageNum & " started"
+        Return 0
     End Function
 
     ' ********************************************************************* 
@@ -55,6 +56,7 @@ Public Class MainForm
     ' ********************************************************************* 
     Private Function m_Printer_OnEndPage() As Integer Handles m_Printer.OnEndPage
         txtStatus.Text = "page finished"
+        Return 0
     End Function
 
     ' ********************************************************************* 
@@ -68,6 +70,7 @@ Public Class MainForm
 
         ' Reset page number counter
         Me.m_PageNum = 0
+        Return 0
     End Function
 
     ' ********************************************************************* 
@@ -78,6 +81,7 @@ Public Class MainForm
     ' ********************************************************************* 
     Private Function m_Printer_OnError() As Integer Handles m_Printer.OnError
         txtStatus.Text = "! ERROR !"
+        Return 0
     End Function
 
     ' *********************************************************************
@@ -87,7 +91,7 @@ Public Class MainForm
     '             Click event arguments
     ' *********************************************************************
     Private Sub btnSrc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSrc.Click
-        If openFileDlg.ShowDialog() = DialogResult.OK Then
+        If openFileDlg.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             txtSrc.Text = openFileDlg.FileName
         End If
     End Sub
@@ -102,7 +106,7 @@ Public Class MainForm
         ' The destination shares the open dialog with the source, so each dialog starts from the
         ' last file picked in either.
         openFileDlg.CheckFileExists = False                     ' The destination may be a new file
-        If openFileDlg.ShowDialog() = DialogResult.OK Then
+        If openFileDlg.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             txtDst.Text = openFileDlg.FileName
         End If
         openFileDlg.CheckFileExists = True
